@@ -1,0 +1,23 @@
+Imports System
+Imports System.Windows.Forms
+Public Class SnakeX_Single_Player_ResetScoresWarning_Dialog
+
+
+    ''' <summary>
+    ''' Enter also runs this, as OK_Button is the form's AcceptButton.
+    ''' </summary>
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        DialogResult = Windows.Forms.DialogResult.OK
+        SnakeX_Single_Player.ResetALLScoresbtn()
+        MsgBox("All scores have been successfully deleted from SnakeX: Single Player.")
+        Close()
+    End Sub
+
+    ''' <summary>
+    ''' Esc also runs this, as Cancel_Button is the CancelButton.
+    ''' </summary>
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        DialogResult = Windows.Forms.DialogResult.Cancel
+        Close()
+    End Sub
+End Class
