@@ -456,7 +456,8 @@ Partial Public Class LightCycleX
             My.Settings.P1Highscore_LC = P1highscore 'stores the highscore
             LightCycleX_NEWHighscores_Dialog.numP1Highscorelbl.Text = CStr(My.Settings.P1Highscore_LC)
             LightCycleX_NEWHighscores_Dialog.Show()
-        ElseIf currentP2score > My.Settings.P2Highscore_LC And LightCycleXGameoverBoolean = True Then
+        End If
+        If currentP2score > My.Settings.P2Highscore_LC And LightCycleXGameoverBoolean = True Then
             My.Settings.P2Highscore_LC = P2highscore 'stores the highscore
             LightCycleX_NEWHighscores_Dialog.numP2Highscorelbl.Text = CStr(My.Settings.P2Highscore_LC)
             LightCycleX_NEWHighscores_Dialog.Show()

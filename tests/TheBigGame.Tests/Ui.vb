@@ -87,6 +87,11 @@ Friend Module Ui
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, New Object() {New KeyEventArgs(key)})
     End Sub
 
+    ''' <summary>Fires one tick of a timer: its Tick handlers run as when the timer fires.</summary>
+    Sub Tick(timer As System.Windows.Forms.Timer)
+        GetType(System.Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Reads settings back from the store, as a restart does.</summary>
     Sub Restart()
         Global.TheBigGame.My.MySettings.Default.Reload()
