@@ -177,6 +177,9 @@ Partial Public Class SnakeX_Two_Player_Battle
     ''' shown back, and settings are saved before the results dialog opens.
     ''' </summary>
     Sub Gameover()
+        ' A game over stops both players, whichever way the round ended.
+        P1DisablePlay()
+        P2DisablePlay()
         BattleGameoverBoolean = True
         Submit_highscores()
         GetandStoresPreviousScore()

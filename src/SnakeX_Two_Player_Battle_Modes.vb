@@ -343,9 +343,8 @@ Partial Public Class SnakeX_Two_Player_Battle
 
     Sub Submit_highscores() 'Updates highscore in this level
 
-        ' This only acts once BattleGameoverBoolean is True. Because of ElseIf, when P1 qualifies,
-        ' P2 is not checked on the same call. The value written is P1highscore as last set by
-        ' updateAllHighscores.
+        ' This only acts once BattleGameoverBoolean is True. Each player's record is checked on
+        ' its own. The value written is P1highscore as last set by updateAllHighscores.
         If currentP1score > My.Settings.P1Highscore_STPB And BattleGameoverBoolean = True Then
             My.Settings.P1Highscore_STPB = P1highscore
             SnakeX_Two_Player_Battle_NewHighscores_Dialog.numP1Highscorelbl.Text = My.Settings.P1Highscore_STPB
@@ -353,7 +352,8 @@ Partial Public Class SnakeX_Two_Player_Battle
             ' This uses the dialog's default form instance, so the label set just above is on the
             ' same instance that is shown.
             SnakeX_Two_Player_Battle_NewHighscores_Dialog.Show()
-        ElseIf currentP2score > My.Settings.P2Highscore_STPB And BattleGameoverBoolean = True Then
+        End If
+        If currentP2score > My.Settings.P2Highscore_STPB And BattleGameoverBoolean = True Then
             My.Settings.P2Highscore_STPB = P2highscore
             SnakeX_Two_Player_Battle_NewHighscores_Dialog.numP2Highscorelbl.Text = My.Settings.P2Highscore_STPB
 

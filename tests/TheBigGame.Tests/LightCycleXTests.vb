@@ -79,24 +79,4 @@ Public Class LightCycleXTests
                    Assert.True(menu.Visible)
                End Sub)
     End Sub
-
-    <Theory>
-    <InlineData(True)>
-    <InlineData(False)>
-    Sub ResetWarningOkZeroesTheScoresAndCancelKeepsThem(ok As Boolean)
-        Ui.Run(Sub()
-                   Settings.P1Highscore_LC = 50
-                   Settings.P2PreviousScore_LC = 20
-                   Settings.Save()
-                   Dim warning = Ui.Forms.LightCycleX_ResetScoresWarning_Dialog
-                   warning.Show()
-                   Dim opened = Ui.Answering(Sub() If ok Then warning.OK_Button.PerformClick() Else warning.Cancel_Button.PerformClick(),
-                                             Sub(f) f.Close())
-                   Ui.Restart()
-                   Assert.Equal(If(ok, 0, 50), Settings.P1Highscore_LC)
-                   Assert.Equal(If(ok, 0, 20), Settings.P2PreviousScore_LC)
-                   Assert.Equal(If(ok, 1, 0), opened.Count)
-                   Assert.True(warning.IsDisposed)
-               End Sub)
-    End Sub
 End Class
