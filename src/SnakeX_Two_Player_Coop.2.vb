@@ -620,8 +620,7 @@ Partial Public Class SnakeX_Two_Player_Coop
 
     Sub Submit_highscores()
 
-        ' This is an ElseIf chain, so each call stores at most one of the three records, checked
-        ' in the order P1, P2, coop.
+        ' Each of the three records, P1, P2 and coop, is checked on its own.
         If currentP1score > My.Settings.P1Highscore_STPC And COOPGameoverBoolean Then
             ' Stores P1highscore, which GetP1highscore keeps equal to the current score while it
             ' beats the saved best.
@@ -630,14 +629,16 @@ Partial Public Class SnakeX_Two_Player_Coop
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.Show()
 
 
-        ElseIf currentP2score > My.Settings.P2Highscore_STPC And COOPGameoverBoolean Then
+        End If
+        If currentP2score > My.Settings.P2Highscore_STPC And COOPGameoverBoolean Then
             My.Settings.P2Highscore_STPC = P2highscore
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.numP2Highscorelbl.Text = My.Settings.P2Highscore_STPC
 
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.Show()
 
 
-        ElseIf CurrentCoopScore > My.Settings.COOPHighscore_STPC And COOPGameoverBoolean Then
+        End If
+        If CurrentCoopScore > My.Settings.COOPHighscore_STPC And COOPGameoverBoolean Then
             My.Settings.COOPHighscore_STPC = CoopHighScore
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.numCOOPHighscorelbl.Text = My.Settings.COOPHighscore_STPC
 

@@ -599,6 +599,9 @@ Partial Public Class SnakeX_Two_Player_Coop
         CoopHighScore = My.Settings.COOPHighscore_STPC
         numcoopHS.Text = CoopHighScore
 
+        PreviousCoopscore = My.Settings.COOPreviousScore_STPC
+        numPrevCoopScore.Text = PreviousCoopscore
+
 
     End Sub
 

@@ -54,7 +54,8 @@ Public Class SnakeXBattleTests
                    game.Show()
                    game.currentP1score = 30
                    game.currentP2score = 40
-                   game.updateAllHighscores()
+                   game.GetP1highscore()
+                   game.GetP2highscore()
                    game.Gameover()
                    Ui.Restart()
                    Assert.Equal(30, Settings.P1Highscore_STPB)

@@ -30,12 +30,16 @@ Friend Module Ui
         End Get
     End Property
 
-    ''' <summary>Runs the body on the UI thread, then disposes every default form instance.</summary>
+    ''' <summary>
+    ''' Runs the body on the UI thread with every setting at its default, then disposes every
+    ''' default form instance.
+    ''' </summary>
     Sub Run(body As Action)
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim done As New ManualResetEventSlim()
         Work.Add(Sub()
                      Try
+                         Global.TheBigGame.My.MySettings.Default.Reset()
                          body()
                      Catch ex As Exception
                          failure = ExceptionDispatchInfo.Capture(ex)
