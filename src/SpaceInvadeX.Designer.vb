@@ -555,7 +555,7 @@ Partial Class SpaceInvadeX
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(155, 19)
         Me.Label4.TabIndex = 229
-        Me.Label4.Text = "SnakeX: Single Player"
+        Me.Label4.Text = "SpaceInvadeX"
         '
         'DateLastPlayedlbl
         '

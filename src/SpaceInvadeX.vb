@@ -234,6 +234,7 @@ Public Class SpaceInvadeX
         ShootTimer.Stop()
         My.Settings.DateLastPlayed_SpaceInvadeX = Datelbl.Text
         DateLastPlayedlbl.Text = My.Settings.DateLastPlayed_SpaceInvadeX
+        My.Settings.Save()
         SpaceInvadeX_Lose_Dialog.Show()
     End Sub
 
@@ -258,6 +259,7 @@ Public Class SpaceInvadeX
             ShootTimer.Stop()
             My.Settings.DateLastPlayed_SpaceInvadeX = Datelbl.Text
             DateLastPlayedlbl.Text = My.Settings.DateLastPlayed_SpaceInvadeX
+            My.Settings.Save()
             SpaceInvadeX_Win_Dialog.Show()
         End If
     End Sub
@@ -366,7 +368,7 @@ Public Class SpaceInvadeX
         End If
 
         'Detect if Aliens reach Spaceship, gameover
-        If AlienX.Location.Y > 370 Then 'if location Y is greater than 370, then execute below actions 
+        If AlienX.Location.Y > 370 And AlienX.Visible Then 'if an alien still in play passes Y 370, then execute below actions
             AlienX.Location = New Point(AlienX.Location.X, AlienX.Location.Y + 26) 'change/move location Y by +26
             Gameover() 'call gameover() function
         End If
@@ -445,7 +447,7 @@ Public Class SpaceInvadeX
         End If
 
         'Detect if Aliens reach Spaceship, gameover
-        If AlienX.Location.Y > 370 Then 'if location Y is greater than 370, then execute below actions
+        If AlienX.Location.Y > 370 And AlienX.Visible Then 'if an alien still in play passes Y 370, then execute below actions
             AlienX.Location = New Point(AlienX.Location.X, AlienX.Location.Y + 26) 'change/move location Y by +26
             Gameover() 'call gameover() function
         End If
@@ -502,6 +504,14 @@ Public Class SpaceInvadeX
         Timelbl.Text = My.Computer.Clock.LocalTime.ToLongTimeString()
         'Read local date from computer and change text of label 
         Datelbl.Text = My.Computer.Clock.LocalTime.ToLongDateString()
+        LocalNameInsertlbl.Text = SystemInformation.UserName
+        DateLastPlayedlbl.Text = My.Settings.DateLastPlayed_SpaceInvadeX
+        ' The aliens go into AlienArray before the first collision check, and the ship's position
+        ' starts where the designer put the ship.
+        AlienArraysub()
+        temp = Spaceship.Location
+        AnimationTimer.Start()
+        RefreshLocalClock.Start()
     End Sub
 
     Private Sub CloseBtn_Click(sender As Object, e As EventArgs) Handles CloseBtn.Click
