@@ -213,6 +213,8 @@ Public Class SnakeX_Single_Player
         While BasicArray <= 51
             If imgsnake.Bounds.IntersectsWith(BodyArray(BasicArray).Bounds) And BodyArray(BasicArray).Visible Then
                 Gameover()
+                ' The first collision ends the game, so the game-over dialog opens once.
+                Exit While
             End If
             BasicArray = BasicArray + 1
         End While

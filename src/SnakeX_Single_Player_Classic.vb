@@ -252,7 +252,12 @@ Public Class SnakeX_Single_Player_Classic
 
             '---------------------------------------
 
-            If imgsnake.Bounds.IntersectsWith(BodyArray(L).Bounds) And BodyArray(L).Visible = True Then Gameover()
+            ' The first collision ends the game; the loop stops there, so the game-over dialog
+            ' opens once.
+            If imgsnake.Bounds.IntersectsWith(BodyArray(L).Bounds) And BodyArray(L).Visible = True Then
+                Gameover()
+                Exit For
+            End If
 
             '---------------------------------------------------
 
@@ -274,14 +279,14 @@ Public Class SnakeX_Single_Player_Classic
         ' writes Highscore_SSPC.
         If currentscore > My.Settings.Highscore_SSPC And ClassicGameoverBoolean = True Then
             My.Settings.Highscore_SSPC = highscore
-            SnakeX_Single_Player_NewHighscore_Dialog.lblHighscore.Text = My.Settings.Highscore_SSPC
+            SnakeX_Single_Player_Classic_NewHighscore_Dialog.lblHighscore.Text = My.Settings.Highscore_SSPC
             '_________________________________________________________________________________
             My.Settings.Name_SSPC = SystemInformation.UserName
-            SnakeX_Single_Player_NewHighscore_Dialog.txtboxName.Text = My.Settings.Name_SSPC
+            SnakeX_Single_Player_Classic_NewHighscore_Dialog.txtboxName.Text = My.Settings.Name_SSPC
 
 
             My.Settings.Save()
-            SnakeX_Single_Player_NewHighscore_Dialog.ShowDialog()
+            SnakeX_Single_Player_Classic_NewHighscore_Dialog.ShowDialog()
         End If
     End Sub
 

@@ -91,6 +91,11 @@ Friend Module Ui
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, New Object() {New KeyEventArgs(key)})
     End Sub
 
+    ''' <summary>A form's control or timer by its field name, for code written for more than one form.</summary>
+    Function Member(form As Form, name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(form)
+    End Function
+
     ''' <summary>Fires one tick of a timer: its Tick handlers run as when the timer fires.</summary>
     Sub Tick(timer As System.Windows.Forms.Timer)
         GetType(System.Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, New Object() {EventArgs.Empty})
