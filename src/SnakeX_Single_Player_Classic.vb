@@ -252,12 +252,8 @@ Public Class SnakeX_Single_Player_Classic
 
             '---------------------------------------
 
-            ' The first collision ends the game; the loop stops there, so the game-over dialog
-            ' opens once.
-            If imgsnake.Bounds.IntersectsWith(BodyArray(L).Bounds) And BodyArray(L).Visible = True Then
-                Gameover()
-                Exit For
-            End If
+            ' The first collision ends the game and the loop, so the game-over dialog opens once.
+            If imgsnake.Bounds.IntersectsWith(BodyArray(L).Bounds) And BodyArray(L).Visible = True Then Gameover() : Exit For
 
             '---------------------------------------------------
 
