@@ -17,8 +17,11 @@ Public Class SnakeX_MainMenu
     End Sub
 
     Private Sub BackToMainMenuBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackToMainMenuBtn.Click
-        ' The cover menu opens before this form closes, so a window stays on screen.
-        TheBigGame_Cover_Menu.Show()
         Me.Close()
+    End Sub
+
+    Private Sub SnakeX_MainMenu_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' However this form closes, the cover menu opens again, so a window stays on screen.
+        TheBigGame_Cover_Menu.Show()
     End Sub
 End Class

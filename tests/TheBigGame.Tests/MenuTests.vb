@@ -44,12 +44,14 @@ Public Class MenuTests
                End Sub)
     End Sub
 
-    <Fact>
-    Sub SnakeXMenuBackShowsTheCoverMenuAndCloses()
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Sub SnakeXMenuClosedAnyWayShowsTheCoverMenu(byBackButton As Boolean)
         Ui.Run(Sub()
                    Dim menu = Ui.Forms.SnakeX_MainMenu
                    menu.Show()
-                   menu.BackToMainMenuBtn.PerformClick()
+                   If byBackButton Then menu.BackToMainMenuBtn.PerformClick() Else menu.Close()
                    Assert.True(menu.IsDisposed)
                    Assert.True(Ui.Forms.TheBigGame_Cover_Menu.Visible)
                End Sub)
