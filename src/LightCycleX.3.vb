@@ -196,20 +196,15 @@ Partial Public Class LightCycleX
 
     Sub P1SnakeBodyLocation()
         Dim count As Integer = 1
-        For count = 1 To 50
-            ' Part count+1 copies part count before part count is overwritten from count-1, so
-            ' each part takes the old position of the one ahead of it rather than the new one.
+        P1BodyArray(51).Location = P1BodyArray(50).Location
+        ' From the tail to the head, so each part takes the old position of the one ahead of it.
+        For count = 49 To 1 Step -1
             P1BodyArray(count + 1).Location = P1BodyArray(count).Location
 
             P1BodyArray(count).Location = P1BodyArray(count - 1).Location
-            If count = 50 Then
-                count = 1
-            Else : count += 1
-            End If
         Next
         ' The head is moved only after this shift, so part 1 ends on the head's position from
         ' before the move and the trail follows the head's path.
-        P1BodyArray(51).Location = P1BodyArray(50).Location
         'Head doesn't move the way other body parts follow so it must be set in a different way'
         P1BodyArray(0).Location = New Point(P1BodyArray(0).Location.X + Player1_Speed_X, P1BodyArray(0).Location.Y + Player1_Speed_Y)
     End Sub
@@ -253,10 +248,6 @@ Partial Public Class LightCycleX
                 If P1BodyArray(0).Bounds.IntersectsWith(P2BodyArray(count).Bounds) Then
                     P1Gameover()
                 End If
-            End If
-            If count = 50 Then
-                count = 1
-            Else : count += 1
             End If
         Next
         'Checks collision with snake 2's head too
@@ -317,19 +308,14 @@ Partial Public Class LightCycleX
 
     Sub P2SnakeBodyLocation()
         Dim count As Integer = 1
-        For count = 1 To 50
-            ' Part count+1 copies part count before part count is overwritten, so each part takes
-            ' the old position of the one ahead of it.
+        P2BodyArray(51).Location = P2BodyArray(50).Location
+        ' From the tail to the head, so each part takes the old position of the one ahead of it.
+        For count = 49 To 1 Step -1
             P2BodyArray(count + 1).Location = P2BodyArray(count).Location
 
             P2BodyArray(count).Location = P2BodyArray(count - 1).Location
-            If count = 50 Then
-                count = 1
-            Else : count += 1
-            End If
         Next
         ' The head moves only after this shift, so part 1 lands on the head's previous position.
-        P2BodyArray(51).Location = P2BodyArray(50).Location
         'Head doesn't move the way other body parts follow so it must be set in a different way'
         P2BodyArray(0).Location = New Point(P2BodyArray(0).Location.X + Player2_Speed_X, P2BodyArray(0).Location.Y + Player2_Speed_Y)
     End Sub
@@ -373,10 +359,6 @@ Partial Public Class LightCycleX
                     P2Gameover()
                 End If
             End If
-            If count = 50 Then
-                count = 1
-            Else : count += 1
-            End If
         Next
         'Checks collision with snake 1's head too
         If P1BodyArray(0).Visible Then
@@ -403,6 +385,7 @@ Partial Public Class LightCycleX
 
 #Region "Gameover Conditions"
     Sub P1Gameover()
+        If LightCycleXGameoverBoolean Then Exit Sub 'the round has already ended, maybe earlier in this tick
         ' The flag must be set before Submit_highscores, which stores records only while it is
         ' True.
         LightCycleXGameoverBoolean = True
@@ -420,6 +403,7 @@ Partial Public Class LightCycleX
         LightCycleX_P2win_Dialog.Show()
     End Sub
     Sub P2Gameover()
+        If LightCycleXGameoverBoolean Then Exit Sub 'the round has already ended, maybe earlier in this tick
         ' The flag must be set before Submit_highscores, which stores records only while it is
         ' True.
         LightCycleXGameoverBoolean = True
@@ -435,6 +419,7 @@ Partial Public Class LightCycleX
         LightCycleX_P1win_Dialog.Show()
     End Sub
     Sub DrawGameover()
+        If LightCycleXGameoverBoolean Then Exit Sub 'the round has already ended, maybe earlier in this tick
         ' The flag must be set before Submit_highscores, which stores records only while it is
         ' True.
         LightCycleXGameoverBoolean = True
@@ -453,12 +438,12 @@ Partial Public Class LightCycleX
     Sub Submit_highscores()
         ' Records are stored only once the game-over flag is set. Save still runs on every call.
         If currentP1score > My.Settings.P1Highscore_LC And LightCycleXGameoverBoolean = True Then
-            My.Settings.P1Highscore_LC = P1highscore 'stores the highscore
+            My.Settings.P1Highscore_LC = currentP1score 'stores the highscore
             LightCycleX_NEWHighscores_Dialog.numP1Highscorelbl.Text = CStr(My.Settings.P1Highscore_LC)
             LightCycleX_NEWHighscores_Dialog.Show()
         End If
         If currentP2score > My.Settings.P2Highscore_LC And LightCycleXGameoverBoolean = True Then
-            My.Settings.P2Highscore_LC = P2highscore 'stores the highscore
+            My.Settings.P2Highscore_LC = currentP2score 'stores the highscore
             LightCycleX_NEWHighscores_Dialog.numP2Highscorelbl.Text = CStr(My.Settings.P2Highscore_LC)
             LightCycleX_NEWHighscores_Dialog.Show()
         End If
@@ -486,11 +471,11 @@ Partial Public Class LightCycleX
         My.Settings.Save()
     End Sub
     Sub updateAllHighscores()
-        If currentP1score > PreviousP1score Then 'updates the P1 highscore whenever the previous score < the current score whilst playing 
+        If currentP1score > P1highscore Then 'updates the P1 highscore whenever the current score passes it whilst playing 
             P1highscore = currentP1score
             numP1HS.Text = CStr(P1highscore)
         End If
-        If currentP2score > PreviousP2score Then 'updates the P2 highscore whenever the previous score < the current score whilst playing 
+        If currentP2score > P2highscore Then 'updates the P2 highscore whenever the current score passes it whilst playing 
             P2highscore = currentP2score
             numP2HS.Text = CStr(P2highscore)
         End If

@@ -7,6 +7,8 @@ Public Class LightCycleXTests
     <InlineData("P1 into the wall", "LightCycleX_P2win_Dialog")>
     <InlineData("P2 into the wall", "LightCycleX_P1win_Dialog")>
     <InlineData("head-on", "LightCycleX_DrawGameover_Dialog")>
+    <InlineData("P1 into P2's trail", "LightCycleX_P2win_Dialog")>
+    <InlineData("P2 into P1's trail", "LightCycleX_P1win_Dialog")>
     Sub CrashEndsTheRoundWithTheRightDialogAndSavesTheDate(crash As String, dialog As String)
         Ui.Run(Sub()
                    Settings.DateLastPlayed_LC = ""
@@ -21,10 +23,18 @@ Public Class LightCycleXTests
                        Case "head-on"
                            game.imgsnake.Location = New Point(300, 300)
                            game.P2imgsnake.Location = New Point(290, 300)
+                       Case "P1 into P2's trail"
+                           game.imgsnake.Location = New Point(300, 300)
+                           game.P2BodyArray(2).Location = New Point(290, 300)
+                           game.P2BodyArray(2).Visible = True
+                       Case "P2 into P1's trail"
+                           game.P2imgsnake.Location = New Point(300, 300)
+                           game.P1BodyArray(2).Location = New Point(290, 300)
+                           game.P1BodyArray(2).Visible = True
                    End Select
                    Ui.Press(game, Keys.Left)
                    Ui.Press(game, Keys.A)
-                   If crash = "P2 into the wall" Then
+                   If crash.StartsWith("P2 into") Then
                        Ui.Tick(game.P2movement)
                    Else
                        Ui.Tick(game.P1movement)
@@ -50,12 +60,52 @@ Public Class LightCycleXTests
                    game.currentP2score = 40
                    Ui.Tick(game.P1movement)
                    Ui.Tick(game.P2movement)
+                   Ui.Tick(game.P1_basic_score)
+                   Ui.Tick(game.P2_basic_score)
                    game.DrawGameover()
                    Ui.Restart()
-                   Assert.Equal(30, Settings.P1Highscore_LC)
-                   Assert.Equal(40, Settings.P2Highscore_LC)
-                   Assert.Equal("30", Ui.Forms.LightCycleX_NEWHighscores_Dialog.numP1Highscorelbl.Text)
-                   Assert.Equal("40", Ui.Forms.LightCycleX_NEWHighscores_Dialog.numP2Highscorelbl.Text)
+                   Assert.Equal(33, Settings.P1Highscore_LC)
+                   Assert.Equal(43, Settings.P2Highscore_LC)
+                   Assert.Equal("33", Ui.Forms.LightCycleX_NEWHighscores_Dialog.numP1Highscorelbl.Text)
+                   Assert.Equal("43", Ui.Forms.LightCycleX_NEWHighscores_Dialog.numP2Highscorelbl.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub AScoreAboveTheLastGameButBelowTheBestLeavesTheBestShown()
+        Ui.Run(Sub()
+                   Settings.P1Highscore_LC = 50
+                   Settings.P1PreviousScore_LC = 10
+                   Settings.P2Highscore_LC = 50
+                   Settings.P2PreviousScore_LC = 10
+                   Dim game = Ui.Forms.LightCycleX
+                   game.Show()
+                   game.currentP1score = 20
+                   game.currentP2score = 20
+                   Ui.Tick(game.P1movement)
+                   Ui.Tick(game.P2movement)
+                   Assert.Equal("50", game.numP1HS.Text)
+                   Assert.Equal("50", game.numP2HS.Text)
+               End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    Sub EachTrailPartTakesThePlaceTheOneAheadOfItLeft(player As Integer)
+        Ui.Run(Sub()
+                   Dim game = Ui.Forms.LightCycleX
+                   game.Show()
+                   Dim body = If(player = 1, game.P1BodyArray, game.P2BodyArray)
+                   Dim movement = If(player = 1, game.P1movement, game.P2movement)
+                   body(0).Location = New Point(100, 300)
+                   Ui.Press(game, If(player = 1, Keys.Right, Keys.D))
+                   For i = 1 To 60
+                       Ui.Tick(movement)
+                   Next
+                   For part = 1 To 51
+                       Assert.Equal(New Point(700 - 10 * part, 300), body(part).Location)
+                   Next
                End Sub)
     End Sub
 
