@@ -106,6 +106,7 @@ Public Class SnakeX_Single_Player
     ''' relies on GameoverBoolean already being True.
     ''' </summary>
     Public Sub Gameover()
+        If GameoverBoolean And Not P1movement.Enabled Then Exit Sub 'this game has already ended, earlier in this tick
 
         GameoverBoolean = True
 
@@ -157,23 +158,17 @@ Public Class SnakeX_Single_Player
         End While
     End Sub
     ''' <summary>
-    ''' Shifts each segment onto the spot of the one ahead of it, working in pairs from the head
-    ''' end. The head moves last, so segment 1 takes the head's old position and not its new one.
+    ''' Shifts each segment onto the spot of the one ahead of it, working from the tail end. The
+    ''' head moves last, so segment 1 takes the head's old position and not its new one.
     ''' </summary>
     Public Sub SnakeBodyLocation()
-        Dim i As Integer = 1
-        While i <= 50
+        Dim i As Integer = 49
+        BodyArray(51).Location = BodyArray(50).Location
+        While i >= 1
             BodyArray(i + 1).Location = BodyArray(i).Location
             BodyArray(i).Location = BodyArray(i - 1).Location
-            If i = 50 Then
-                i = 1
-            Else
-                i = i + 1
-            End If
-
-            i = i + 1
+            i = i - 1
         End While
-        BodyArray(51).Location = BodyArray(50).Location
         ' The head moves one step of Speed_X and Speed_y per tick. A step is 10 px, the same as a
         ' segment's width and height.
         BodyArray(0).Location = New Point(BodyArray(0).Location.X + Speed_X, BodyArray(0).Location.Y + Speed_y)
@@ -238,7 +233,7 @@ Public Class SnakeX_Single_Player
     Public Sub Submit_highscore()
 
         If currentscore > My.Settings.Highscore_SSP And GameoverBoolean = True Then
-            My.Settings.Highscore_SSP = highscore
+            My.Settings.Highscore_SSP = currentscore
             SnakeX_Single_Player_NewHighscore_Dialog.lblHighscore.Text = My.Settings.Highscore_SSP
             My.Settings.Name_SSP = SystemInformation.UserName
             SnakeX_Single_Player_NewHighscore_Dialog.txtboxName.Text = My.Settings.Name_SSP
@@ -487,11 +482,13 @@ Public Class SnakeX_Single_Player
         My.Settings.TotalScore_SSP = totalscore
     End Sub
     ''' <summary>
-    ''' Clears the stored previous, total and high scores and saves the settings at once.
+    ''' Clears the current and total scores and the stored previous, total and high scores, and
+    ''' saves the settings at once.
     ''' </summary>
     Public Sub ResetALLScoresbtn()
         currentscore = 0
         numcurscore.Text = currentscore
+        totalscore = 0
         My.Settings.PreviousScore_SSP = 0
         numprevscore.Text = My.Settings.PreviousScore_SSP
         My.Settings.TotalScore_SSP = 0

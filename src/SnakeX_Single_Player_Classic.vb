@@ -118,6 +118,7 @@ Public Class SnakeX_Single_Player_Classic
     '________________________________________________________________________
 
     Public Sub Gameover()
+        If ClassicGameoverBoolean And Not P1movement.Enabled Then Exit Sub 'this game has already ended, earlier in this tick
         ' Set first so Submit_highscore, called below, passes its game-over test.
         ClassicGameoverBoolean = True
         P1movement.Enabled = False
@@ -196,23 +197,18 @@ Public Class SnakeX_Single_Player_Classic
     Public Sub SnakeBodyLocation()
         'TOP
 
-        For k As Integer = 1 To 50
+        BodyArray(51).Location = BodyArray(50).Location
+        For k As Integer = 49 To 1 Step -1
 
-            ' The body adds 1 to k and Next adds another, so this runs for k = 1, 3, ..., 49; each
-            ' pass sets segment k+1 from k and then segment k from k - 1.
+            ' From the tail to the head, so each pass sets segment k+1 from k and then segment k
+            ' from k - 1 before either of those has moved.
             BodyArray(k + 1).Location = BodyArray(k).Location
             BodyArray(k).Location = BodyArray(k - 1).Location
 
 
-            If k = 50 Then
-                k = 1
-            Else
-                k += 1
-            End If
         Next
 
 
-        BodyArray(51).Location = BodyArray(50).Location
         ' The head moves last, so the segments above copy its old position before it steps 15
         ' pixels in the current direction.
         BodyArray(0).Location = New Point(BodyArray(0).Location.X + Speed_X, BodyArray(0).Location.Y + Speed_y)
@@ -274,7 +270,7 @@ Public Class SnakeX_Single_Player_Classic
         ' The score is compared with the stored value, so this must run before anything else
         ' writes Highscore_SSPC.
         If currentscore > My.Settings.Highscore_SSPC And ClassicGameoverBoolean = True Then
-            My.Settings.Highscore_SSPC = highscore
+            My.Settings.Highscore_SSPC = currentscore
             SnakeX_Single_Player_Classic_NewHighscore_Dialog.lblHighscore.Text = My.Settings.Highscore_SSPC
             '_________________________________________________________________________________
             My.Settings.Name_SSPC = SystemInformation.UserName
@@ -614,10 +610,11 @@ Public Class SnakeX_Single_Player_Classic
     End Sub
     Public Sub ResetALLScoresbtn()
 
-        ' Only currentscore and the stored settings are zeroed; the previouscore, totalscore and
+        ' Only currentscore, totalscore and the stored settings are zeroed; the previouscore and
         ' highscore fields keep their values until the next load.
         currentscore = 0
         numcurscore.Text = currentscore
+        totalscore = 0
         '______________________________________________________________________________
         My.Settings.PreviousScore_SSPC = 0
         numprevscore.Text = My.Settings.PreviousScore_SSPC

@@ -169,6 +169,9 @@ Partial Public Class SnakeX_Two_Player_Battle
                 Player2_Speed_Y = 0
                 Player2_Speed_X = -10
         End Select
+        ' A snake that is out, its head hidden, stays still; at game over both are out.
+        If Not imgsnake.Visible Then P1movement.Enabled = False : P1_basic_score.Enabled = False
+        If Not P2imgsnake.Visible Then P2movement.Enabled = False : P2_basic_score.Enabled = False
     End Sub
 #End Region
 
@@ -177,6 +180,7 @@ Partial Public Class SnakeX_Two_Player_Battle
     ''' shown back, and settings are saved before the results dialog opens.
     ''' </summary>
     Sub Gameover()
+        If BattleGameoverBoolean Then Exit Sub 'this round has already ended, earlier in this tick
         ' A game over stops both players, whichever way the round ended.
         P1DisablePlay()
         P2DisablePlay()
@@ -224,20 +228,14 @@ Partial Public Class SnakeX_Two_Player_Battle
     End Sub
 
     Sub P1SnakeBodyLocation()
-        ' The counter is also changed inside the body, so this pass touches the odd indices 1, 3,
-        ' ... 49. Each one moves segment i+1 to segment i's spot and segment i to segment i-1's
-        ' spot.
-        For ShiftArray1 As Integer = 1 To 50 Step +1
+        ' From the tail to the head, each pass moves segment i+1 to segment i's spot and segment i
+        ' to segment i-1's spot before either of those has moved.
+        P1BodyArray(51).Location = P1BodyArray(50).Location
+        For ShiftArray1 As Integer = 49 To 1 Step -1
             P1BodyArray(ShiftArray1 + 1).Location = P1BodyArray(ShiftArray1).Location
             P1BodyArray(ShiftArray1).Location = P1BodyArray(ShiftArray1 - 1).Location
-            If ShiftArray1 = 50 Then
-                ShiftArray1 = 1
-            Else
-                ShiftArray1 += 1
-            End If
         Next
 
-        P1BodyArray(51).Location = P1BodyArray(50).Location
         ' The head moves last, so segment 1 has already taken the head's previous spot.
         P1BodyArray(0).Location = New Point(P1BodyArray(0).Location.X + Player1_Speed_X, P1BodyArray(0).Location.Y + Player1_Speed_Y)
     End Sub
@@ -330,21 +328,16 @@ Partial Public Class SnakeX_Two_Player_Battle
     End Sub
 
     ''' <summary>
-    ''' Same shifting as player 1: odd indices 1 to 49 are touched. The head moves last, so segment
-    ''' 1 gets its previous spot.
+    ''' Same shifting as player 1, from the tail to the head. The head moves last, so segment 1
+    ''' gets its previous spot.
     ''' </summary>
     Sub P2SnakeBodyLocation()
-        For ShiftArray1 As Integer = 1 To 50 Step +1
+        P2BodyArray(51).Location = P2BodyArray(50).Location
+        For ShiftArray1 As Integer = 49 To 1 Step -1
             P2BodyArray(ShiftArray1 + 1).Location = P2BodyArray(ShiftArray1).Location
             P2BodyArray(ShiftArray1).Location = P2BodyArray(ShiftArray1 - 1).Location
-            If ShiftArray1 = 50 Then
-                ShiftArray1 = 1
-            Else
-                ShiftArray1 += 1
-            End If
         Next
 
-        P2BodyArray(51).Location = P2BodyArray(50).Location
         P2BodyArray(0).Location = New Point(P2BodyArray(0).Location.X + Player2_Speed_X, P2BodyArray(0).Location.Y + Player2_Speed_Y)
     End Sub
 

@@ -33,9 +33,11 @@ Public Class SnakeX_Two_Player_Battle_Dialog
         'check if high score
         SnakeX_Two_Player_Battle.HandleScoresUponFormLoad()
 
-        ' Bodies and food are hidden before RandomiseFoodLocationsuponload runs.
+        ' Bodies are hidden and the food shown for the new scores of 0 before
+        ' RandomiseFoodLocationsuponload runs.
         SnakeX_Two_Player_Battle.MakeP1andP2SnakeBodiesInvisible()
-        SnakeX_Single_Player.HideFruitAndRock()
+        SnakeX_Two_Player_Battle.P1_BattleontimerScore()
+        SnakeX_Two_Player_Battle.P2_BattleontimerScore()
         SnakeX_Two_Player_Battle.RandomiseFoodLocationsuponload()
         'hide gameover-labels
         SnakeX_Two_Player_Battle.P1Gameover.Hide()

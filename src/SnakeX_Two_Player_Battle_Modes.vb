@@ -344,9 +344,9 @@ Partial Public Class SnakeX_Two_Player_Battle
     Sub Submit_highscores() 'Updates highscore in this level
 
         ' This only acts once BattleGameoverBoolean is True. Each player's record is checked on
-        ' its own. The value written is P1highscore as last set by updateAllHighscores.
+        ' its own. The value written is the current score that beat it.
         If currentP1score > My.Settings.P1Highscore_STPB And BattleGameoverBoolean = True Then
-            My.Settings.P1Highscore_STPB = P1highscore
+            My.Settings.P1Highscore_STPB = currentP1score
             SnakeX_Two_Player_Battle_NewHighscores_Dialog.numP1Highscorelbl.Text = My.Settings.P1Highscore_STPB
 
             ' This uses the dialog's default form instance, so the label set just above is on the
@@ -354,7 +354,7 @@ Partial Public Class SnakeX_Two_Player_Battle
             SnakeX_Two_Player_Battle_NewHighscores_Dialog.Show()
         End If
         If currentP2score > My.Settings.P2Highscore_STPB And BattleGameoverBoolean = True Then
-            My.Settings.P2Highscore_STPB = P2highscore
+            My.Settings.P2Highscore_STPB = currentP2score
             SnakeX_Two_Player_Battle_NewHighscores_Dialog.numP2Highscorelbl.Text = My.Settings.P2Highscore_STPB
 
             SnakeX_Two_Player_Battle_NewHighscores_Dialog.Show()
@@ -366,9 +366,8 @@ Partial Public Class SnakeX_Two_Player_Battle
     End Sub
 
     ''' <summary>
-    ''' Only the current scores, the settings and the labels are zeroed. The fields P1highscore,
-    ''' P2highscore, PreviousP1score and PreviousP2score keep their values, so updateAllHighscores
-    ''' still compares against the old previous scores until the form loads again.
+    ''' The current, previous and best scores, the settings and the labels are all zeroed, so
+    ''' updateAllHighscores compares against the cleared best scores.
     ''' </summary>
     Sub ResetALLScoresbtn() 'Resets highscore, current score and previous score to 0 this level again
         currentP1score = 0
@@ -378,32 +377,35 @@ Partial Public Class SnakeX_Two_Player_Battle
         numP2CS.Text = currentP2score
 
         My.Settings.P1PreviousScore_STPB = 0
+        PreviousP1score = 0
         numP1prevscore.Text = My.Settings.P1PreviousScore_STPB
 
         My.Settings.P1Highscore_STPB = 0
+        P1highscore = 0
         numP1HS.Text = My.Settings.P1Highscore_STPB
 
         My.Settings.P2PreviousScore_STPB = 0
+        PreviousP2score = 0
         numP2prevscore.Text = My.Settings.P2PreviousScore_STPB
 
         My.Settings.P2Highscore_STPB = 0
+        P2highscore = 0
         numP2HS.Text = My.Settings.P2Highscore_STPB
 
         My.Settings.Save()
     End Sub
 
     ''' <summary>
-    ''' Each player is compared with their previous round's score, not with the saved best. Once
-    ''' currentP1score passes PreviousP1score, every later fruit moves P1highscore and its label up
-    ''' to the current score.
+    ''' Each player is compared with their best score. Once currentP1score passes P1highscore,
+    ''' every later fruit moves P1highscore and its label up to the current score.
     ''' </summary>
     Sub updateAllHighscores()
-        If currentP1score > PreviousP1score Then
+        If currentP1score > P1highscore Then
             P1highscore = currentP1score
             numP1HS.Text = P1highscore
         End If
 
-        If currentP2score > PreviousP2score Then
+        If currentP2score > P2highscore Then
             P2highscore = currentP2score
             numP2HS.Text = P2highscore
         End If

@@ -210,20 +210,15 @@ Partial Public Class SnakeX_Two_Player_Coop
     End Sub
 
     Sub P1SnakeBodyLocation()
-        Dim index As Integer = 1
+        Dim index As Integer = 49
+        P1BodyArray(51).Location = P1BodyArray(50).Location
         Do
-            ' Walks the odd indices 1, 3, ..., 49 and shifts one pair per pass. Segments are moved
-            ' before the head so segment 1 takes the head's old spot.
+            ' Walks from the tail to the head, so each segment takes the old spot of the one ahead.
+            ' Segments are moved before the head so segment 1 takes the head's old spot.
             P1BodyArray(index + 1).Location = P1BodyArray(index).Location
             P1BodyArray(index).Location = P1BodyArray(index - 1).Location
-            If index = 50 Then
-                index = 1
-            Else
-                index = index + 1
-            End If
-            index = index + 1
-        Loop Until index = 51
-        P1BodyArray(51).Location = P1BodyArray(50).Location
+            index = index - 1
+        Loop Until index = 0
         ' The head moves last, by 10 px along one axis per tick. The wall and collision checks in
         ' the tick run after this, so they test the new position.
         P1BodyArray(0).Location = New System.Drawing.Point(P1BodyArray(0).Location.X + Player1_Speed_X, P1BodyArray(0).Location.Y + Player1_Speed_Y)
@@ -273,13 +268,8 @@ Partial Public Class SnakeX_Two_Player_Coop
                 End If
             End If
 
-            ' The loop visits odd segments 1 to 49 of the other snake. The head (0) and the tail
-            ' (51) are checked separately below.
-            If index = 50 Then
-                index = 1
-            Else
-                index = index + 1
-            End If
+            ' The loop visits segments 1 to 50 of the other snake. The head (0) and the tail (51)
+            ' are checked separately below.
             index = index + 1
         Loop Until index = 51
 
@@ -338,19 +328,14 @@ Partial Public Class SnakeX_Two_Player_Coop
     End Sub
 
     Sub P2SnakeBodyLocation()
-        Dim index As Integer = 1
+        Dim index As Integer = 49
+        P2BodyArray(51).Location = P2BodyArray(50).Location
         Do
-            ' Same pairwise shift as player 1. Segments move first and the head moves last.
+            ' Same shift from the tail as player 1. Segments move first and the head moves last.
             P2BodyArray(index + 1).Location = P2BodyArray(index).Location
             P2BodyArray(index).Location = P2BodyArray(index - 1).Location
-            If index = 50 Then
-                index = 1
-            Else
-                index = index + 1
-            End If
-            index = index + 1
-        Loop Until index = 51
-        P2BodyArray(51).Location = P2BodyArray(50).Location
+            index = index - 1
+        Loop Until index = 0
         P2BodyArray(0).Location = New System.Drawing.Point(P2BodyArray(0).Location.X + Player2_Speed_X, P2BodyArray(0).Location.Y + Player2_Speed_Y)
     End Sub
 
@@ -393,13 +378,8 @@ Partial Public Class SnakeX_Two_Player_Coop
                 End If
             End If
 
-            ' The loop visits odd segments 1 to 49 of player 1. Segments 0 and 51 are checked
+            ' The loop visits segments 1 to 50 of player 1. Segments 0 and 51 are checked
             ' below.
-            If index = 50 Then
-                index = 1
-            Else
-                index = index + 1
-            End If
             index = index + 1
         Loop Until index = 51
 
@@ -622,16 +602,15 @@ Partial Public Class SnakeX_Two_Player_Coop
 
         ' Each of the three records, P1, P2 and coop, is checked on its own.
         If currentP1score > My.Settings.P1Highscore_STPC And COOPGameoverBoolean Then
-            ' Stores P1highscore, which GetP1highscore keeps equal to the current score while it
-            ' beats the saved best.
-            My.Settings.P1Highscore_STPC = P1highscore
+            ' Stores the current score that beat the saved best.
+            My.Settings.P1Highscore_STPC = currentP1score
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.numP1Highscorelbl.Text = My.Settings.P1Highscore_STPC
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.Show()
 
 
         End If
         If currentP2score > My.Settings.P2Highscore_STPC And COOPGameoverBoolean Then
-            My.Settings.P2Highscore_STPC = P2highscore
+            My.Settings.P2Highscore_STPC = currentP2score
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.numP2Highscorelbl.Text = My.Settings.P2Highscore_STPC
 
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.Show()
@@ -639,7 +618,7 @@ Partial Public Class SnakeX_Two_Player_Coop
 
         End If
         If CurrentCoopScore > My.Settings.COOPHighscore_STPC And COOPGameoverBoolean Then
-            My.Settings.COOPHighscore_STPC = CoopHighScore
+            My.Settings.COOPHighscore_STPC = CurrentCoopScore
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.numCOOPHighscorelbl.Text = My.Settings.COOPHighscore_STPC
 
             SnakeX_Two_Player_Coop_NewHighscores_Dialog.Show()

@@ -50,11 +50,11 @@ Partial Public Class SnakeX_Two_Player_Coop
         'Purpose of this sub is to update all highscores, and current Score  if current score exceeds them
         'Also updates labels to reflect changes 
 
-        If currentP1score > PreviousP1score Then
+        If currentP1score > P1highscore Then
             P1highscore = currentP1score
             numP1HS.Text = P1highscore
         End If
-        If currentP2score > PreviousP2score Then
+        If currentP2score > P2highscore Then
             P2highscore = currentP2score
             numP2HS.Text = P2highscore
         End If
@@ -68,7 +68,7 @@ Partial Public Class SnakeX_Two_Player_Coop
         numcoopscore.Text = CurrentCoopScore
 
 
-        If CurrentCoopScore > PreviousCoopscore Then
+        If CurrentCoopScore > CoopHighScore Then
             CoopHighScore = CurrentCoopScore
             numcoopHS.Text = CurrentCoopScore
 

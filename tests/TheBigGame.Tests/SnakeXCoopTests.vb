@@ -45,4 +45,26 @@ Public Class SnakeXCoopTests
                    Assert.Equal({"30", "40", "70"}, {board.numP1Highscorelbl.Text, board.numP2Highscorelbl.Text, board.numCOOPHighscorelbl.Text})
                End Sub)
     End Sub
+
+    <Fact>
+    Sub AFruitAboveTheLastGameButBelowTheBestLeavesTheBestShown()
+        Ui.Run(Sub()
+                   Settings.P1Highscore_STPC = 500
+                   Settings.P1PreviousScore_STPC = 10
+                   Settings.P2Highscore_STPC = 500
+                   Settings.P2PreviousScore_STPC = 10
+                   Settings.COOPHighscore_STPC = 900
+                   Settings.COOPreviousScore_STPC = 20
+                   Dim game = Ui.Forms.SnakeX_Two_Player_Coop
+                   game.Show()
+                   game.Apple.Location = New Point(game.imgsnake.Left + 10, game.imgsnake.Top)
+                   Ui.Press(game, Keys.Right)
+                   Ui.Tick(game.P1movement)
+                   game.Apple.Location = New Point(game.P2imgsnake.Left + 10, game.P2imgsnake.Top)
+                   Ui.Press(game, Keys.D)
+                   Ui.Tick(game.P2movement)
+                   Assert.Equal("200", game.numcoopscore.Text)
+                   Assert.Equal({"500", "500", "900"}, {game.numP1HS.Text, game.numP2HS.Text, game.numcoopHS.Text})
+               End Sub)
+    End Sub
 End Class

@@ -10,6 +10,18 @@ Imports System.Threading
 Friend Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)()
     Private ReadOnly Worker As Thread = StartWorker()
+    Private ReadOnly SoundConfig As String = UseNullSoundDevice()
+
+    ''' <summary>
+    ''' With no sound card, Mono plays a sound on a thread that never ends, and that thread can hold
+    ''' up the end of the test run. ALSA's null device takes the game's sounds instead, so each ends.
+    ''' </summary>
+    Private Function UseNullSoundDevice() As String
+        Dim config = IO.Path.Combine(IO.Path.GetTempPath(), "TheBigGame.Tests.asound.conf")
+        IO.File.WriteAllText(config, "pcm.!default { type null }" & vbLf)
+        Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", config)
+        Return config
+    End Function
 
     Private Function StartWorker() As Thread
         Dim t As New Thread(Sub()
@@ -69,6 +81,7 @@ Friend Module Ui
         Dim seen As New HashSet(Of Form)()
         Dim timer As New System.Windows.Forms.Timer() With {.Interval = 20}
         AddHandler timer.Tick, Sub()
+                                   seen.RemoveWhere(Function(f) Not f.Visible) ' a window shown again is answered again
                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                                        If f.Modal AndAlso f.Visible AndAlso seen.Add(f) Then
                                            opened.Add(f.GetType().Name)
