@@ -294,7 +294,8 @@ Public Class SpaceInvadeX
                     Me.Controls.Remove(obj)
                 End If
 
-                If B2RBound.IntersectsWith(AlienRBound) Then
+                ' A later bullet counts only while the alien is still in play, so an alien scores once.
+                If B2RBound.IntersectsWith(AlienRBound) And obj.Visible Then
                     obj.Visible = False 'set visibility of object to false
                     Bullet2.Visible = False 'set visibility of bullet to false
                     Bullet2.Location = temp 'put back into spaceship position
@@ -302,7 +303,7 @@ Public Class SpaceInvadeX
                     Me.Controls.Remove(obj)
                 End If
 
-                If B3RBound.IntersectsWith(AlienRBound) Then
+                If B3RBound.IntersectsWith(AlienRBound) And obj.Visible Then
                     obj.Visible = False 'set visibility of object to false
                     Bullet3.Visible = False 'set visibility of bullet to false
                     Bullet3.Location = temp 'put back into spaceship position
@@ -310,7 +311,7 @@ Public Class SpaceInvadeX
                     Me.Controls.Remove(obj)
                 End If
 
-                If B4RBound.IntersectsWith(AlienRBound) Then
+                If B4RBound.IntersectsWith(AlienRBound) And obj.Visible Then
                     obj.Visible = False 'set visibility of object to false
                     Bullet4.Visible = False 'set visibility of bullet to false
                     Bullet4.Location = temp 'put back into spaceship position
