@@ -385,7 +385,7 @@ Partial Public Class LightCycleX
 
 #Region "Gameover Conditions"
     Sub P1Gameover()
-        If LightCycleXGameoverBoolean Then Exit Sub 'the round has already ended, maybe earlier in this tick
+        If LightCycleXGameoverBoolean And Not (P1movement.Enabled Or P2movement.Enabled) Then Exit Sub 'the round has already ended, earlier in this tick
         ' The flag must be set before Submit_highscores, which stores records only while it is
         ' True.
         LightCycleXGameoverBoolean = True
@@ -403,7 +403,7 @@ Partial Public Class LightCycleX
         LightCycleX_P2win_Dialog.Show()
     End Sub
     Sub P2Gameover()
-        If LightCycleXGameoverBoolean Then Exit Sub 'the round has already ended, maybe earlier in this tick
+        If LightCycleXGameoverBoolean And Not (P1movement.Enabled Or P2movement.Enabled) Then Exit Sub 'the round has already ended, earlier in this tick
         ' The flag must be set before Submit_highscores, which stores records only while it is
         ' True.
         LightCycleXGameoverBoolean = True
@@ -419,7 +419,7 @@ Partial Public Class LightCycleX
         LightCycleX_P1win_Dialog.Show()
     End Sub
     Sub DrawGameover()
-        If LightCycleXGameoverBoolean Then Exit Sub 'the round has already ended, maybe earlier in this tick
+        If LightCycleXGameoverBoolean And Not (P1movement.Enabled Or P2movement.Enabled) Then Exit Sub 'the round has already ended, earlier in this tick
         ' The flag must be set before Submit_highscores, which stores records only while it is
         ' True.
         LightCycleXGameoverBoolean = True
