@@ -110,7 +110,7 @@ Partial Public Class LightCycleX
         P2BodyArray(51) = P2imgsnake52
     End Sub
 
-    Sub search_Keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Sub LightCycleX_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Up
                 ' Any arrow key starts only player 1's timers. Player 2's timers stay off until a

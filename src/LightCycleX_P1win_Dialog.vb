@@ -1,6 +1,6 @@
 Public Class LightCycleX_P1win_Dialog
 
-    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YesButton.Click
+    Private Sub YesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YesButton.Click
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
 
@@ -32,7 +32,7 @@ Public Class LightCycleX_P1win_Dialog
     End Sub
 
 
-    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoButton.Click
+    Private Sub NoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoButton.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         LightCycleX.Close()
         LightCyclesX_MainMenu.Show()

@@ -76,7 +76,7 @@ Public Class SnakeX_Single_Player
     ''' The first arrow key starts both timers. Each key sets one axis to plus or minus 10 and
     ''' zeroes the other, so the snake never moves diagonally.
     ''' </summary>
-    Sub search_Keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Sub SnakeX_Single_Player_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Up
                 P1movement.Enabled = True

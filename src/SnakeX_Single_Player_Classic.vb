@@ -78,7 +78,7 @@ Public Class SnakeX_Single_Player_Classic
 
 
     End Sub
-    Public Sub search_Keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Public Sub SnakeX_Single_Player_Classic_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
 
         '_____________________________

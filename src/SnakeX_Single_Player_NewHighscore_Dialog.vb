@@ -4,7 +4,7 @@ Public Class SnakeX_Single_Player_NewHighscore_Dialog
         Close()
     End Sub
 
-    Private Sub HighscoreUserInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SnakeX_Single_Player_NewHighscore_Dialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtboxName.Text = My.Settings.Name_SSP
         ' Name and score come from saved settings; the box only displays the name, never edits it.
         txtboxName.ReadOnly = True

@@ -126,7 +126,7 @@ Partial Public Class SnakeX_Two_Player_Battle
     ''' Arrows steer player 1 and WASD steers player 2, 10 px per tick. A snake's timers start only
     ''' on its first key, so it stays still until then.
     ''' </summary>
-    Sub search_Keydown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
+    Sub SnakeX_Two_Player_Battle_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.Up
                 P1movement.Enabled = True

@@ -116,7 +116,7 @@ Partial Public Class SnakeX_Two_Player_Coop
         P2BodyArray(51) = (P2imgsnake52)
     End Sub
 
-    Sub search_Keydown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Sub SnakeX_Two_Player_Coop_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Arrow keys steer player 1 and W/A/S/D steer player 2. A player's first key press starts
         ' that player's movement and score timers.
         Select Case e.KeyCode
