@@ -91,7 +91,7 @@ Partial Public Class LightCycleX
     'VARIABLES 
 
     'Score Counters - P1
-    Public currentP1score As Integer = (0)
+    Public currentP1score As Integer = 0
     ''' <summary>
     ''' Integer fields default to 0, so the high score and previous score start at 0 on each new
     ''' instance of the form.
@@ -100,7 +100,7 @@ Partial Public Class LightCycleX
     Public PreviousP1score As Integer
 
     'Score Counters - P2
-    Public currentP2score As Integer = (0)
+    Public currentP2score As Integer = 0
     ''' <summary>
     ''' These start at 0 on each new instance, the same as the P1 fields.
     ''' </summary>
@@ -108,14 +108,14 @@ Partial Public Class LightCycleX
     Public PreviousP2score As Integer
 
     'Both players moving up, down, left or right (all initially set to zero)
-    Dim Player1_Speed_X As Integer = (0)
+    Dim Player1_Speed_X As Integer = 0
     ''' <summary>
     ''' Dim at class level makes a field Private, so unlike the Public score fields these can only
     ''' be reached from this form.
     ''' </summary>
-    Dim Player1_Speed_Y As Integer = (0)
-    Dim Player2_Speed_X As Integer = (0)
-    Dim Player2_Speed_Y As Integer = (0)
+    Dim Player1_Speed_Y As Integer = 0
+    Dim Player2_Speed_X As Integer = 0
+    Dim Player2_Speed_Y As Integer = 0
 
     'P1 and 2 body array as at most there can be 52 additional images to go in the array
 

@@ -243,7 +243,7 @@ Partial Public Class SnakeX_Two_Player_Battle
     Sub P1wallintersects()
         ' The split wall counts like the outer walls. Hitting any of them ends only this player's
         ' run.
-        If CBool(P1BodyArray(0).Bounds.IntersectsWith(bottomwall.Bounds) Or P1BodyArray(0).Bounds.IntersectsWith(topwall.Bounds) Or P1BodyArray(0).Bounds.IntersectsWith(leftwall.Bounds) Or P1BodyArray(0).Bounds.IntersectsWith(rightwall.Bounds) Or P1BodyArray(0).Bounds.IntersectsWith(SplitWall.Bounds)) Then
+        If P1BodyArray(0).Bounds.IntersectsWith(bottomwall.Bounds) Or P1BodyArray(0).Bounds.IntersectsWith(topwall.Bounds) Or P1BodyArray(0).Bounds.IntersectsWith(leftwall.Bounds) Or P1BodyArray(0).Bounds.IntersectsWith(rightwall.Bounds) Or P1BodyArray(0).Bounds.IntersectsWith(SplitWall.Bounds) Then
             P1DisablePlay()
             ShouldItBeGameover()
         End If
@@ -265,7 +265,7 @@ Partial Public Class SnakeX_Two_Player_Battle
         ' This starts at 2 because segment 1 takes the head's previous spot every tick. Hidden
         ' segments are skipped, since they sit stacked on the body without being in play.
         For BodyPart As Integer = 2 To 51 Step +1
-            If CBool(imgsnake.Bounds.IntersectsWith(P1BodyArray(BodyPart).Bounds) And P1BodyArray(BodyPart).Visible) Then
+            If imgsnake.Bounds.IntersectsWith(P1BodyArray(BodyPart).Bounds) And P1BodyArray(BodyPart).Visible Then
                 P1DisablePlay()
                 ShouldItBeGameover()
             End If
@@ -342,7 +342,7 @@ Partial Public Class SnakeX_Two_Player_Battle
     End Sub
 
     Sub P2wallintersects()
-        If CBool(P2BodyArray(0).Bounds.IntersectsWith(bottomwall.Bounds) Or P2BodyArray(0).Bounds.IntersectsWith(topwall.Bounds) Or P2BodyArray(0).Bounds.IntersectsWith(leftwall.Bounds) Or P2BodyArray(0).Bounds.IntersectsWith(rightwall.Bounds) Or P2BodyArray(0).Bounds.IntersectsWith(SplitWall.Bounds)) Then
+        If P2BodyArray(0).Bounds.IntersectsWith(bottomwall.Bounds) Or P2BodyArray(0).Bounds.IntersectsWith(topwall.Bounds) Or P2BodyArray(0).Bounds.IntersectsWith(leftwall.Bounds) Or P2BodyArray(0).Bounds.IntersectsWith(rightwall.Bounds) Or P2BodyArray(0).Bounds.IntersectsWith(SplitWall.Bounds) Then
             P2DisablePlay()
             ShouldItBeGameover()
         End If
@@ -364,7 +364,7 @@ Partial Public Class SnakeX_Two_Player_Battle
     Sub P2SnakeBodyCollisionOnItself()
         ' Starts at 2 for the same reason as player 1, and only visible segments count.
         For BodyPart As Integer = 2 To 51 Step +1
-            If CBool(P2imgsnake.Bounds.IntersectsWith(P2BodyArray(BodyPart).Bounds) And P2BodyArray(BodyPart).Visible) Then
+            If P2imgsnake.Bounds.IntersectsWith(P2BodyArray(BodyPart).Bounds) And P2BodyArray(BodyPart).Visible Then
                 P2DisablePlay()
                 ShouldItBeGameover()
             End If
@@ -396,7 +396,7 @@ Partial Public Class SnakeX_Two_Player_Battle
     ''' </summary>
     Sub CheckFruits(ByVal Fruit As PictureBox)
 
-        If CBool(imgsnake.Bounds.IntersectsWith(Fruit.Bounds) And Fruit.Visible = True) Then
+        If imgsnake.Bounds.IntersectsWith(Fruit.Bounds) And Fruit.Visible = True Then
             If Fruit.Location = P1Apple.Location Then
                 P1_AppleMove()
                 Applesound()
@@ -421,7 +421,7 @@ Partial Public Class SnakeX_Two_Player_Battle
             End If
         End If
 
-        If CBool(P2imgsnake.Bounds.IntersectsWith(Fruit.Bounds) And Fruit.Visible = True) Then
+        If P2imgsnake.Bounds.IntersectsWith(Fruit.Bounds) And Fruit.Visible = True Then
             If Fruit.Location = P2Apple.Location Then
                 P2_AppleMove()
                 Applesound()
