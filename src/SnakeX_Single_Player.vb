@@ -142,19 +142,19 @@ Public Class SnakeX_Single_Player
     ''' 999, so the interval is 80 ms. Above 5000 the interval is 7 ms.
     ''' </summary>
     Public Sub SnakeSpeed()
-        Dim Speed() As Integer = {199, 399, 999, 1299, 1299, 2199, 2799, 3499, 3999, 4499, 4899, 5000}
+        Dim ScoreToGameSpeed() As Integer = {199, 399, 999, 1299, 1299, 2199, 2799, 3499, 3999, 4499, 4899, 5000}
         Dim SpeedInterval() As Integer = {90, 85, 80, 70, 55, 45, 40, 35, 30, 25, 15, 10}
-        Dim Gamespeed As Integer = 0
+        Dim MoveIntervalIndex As Integer = 0
 
-        While Gamespeed <= 11
-            If currentscore < Speed(Gamespeed) Then
-                P1movement.Interval = SpeedInterval(Gamespeed)
+        While MoveIntervalIndex <= 11
+            If currentscore < ScoreToGameSpeed(MoveIntervalIndex) Then
+                P1movement.Interval = SpeedInterval(MoveIntervalIndex)
                 Exit While
             End If
             If currentscore > 5000 Then
                 P1movement.Interval = 7
             End If
-            Gamespeed = Gamespeed + 1
+            MoveIntervalIndex = MoveIntervalIndex + 1
         End While
     End Sub
     ''' <summary>
@@ -187,15 +187,15 @@ Public Class SnakeX_Single_Player
     ''' only on form load.
     ''' </summary>
     Public Sub SnakeGrowth()
-        Dim i As Integer = 99
-        Dim Arraybasic As Integer = 1
+        Dim Scorecounter As Integer = 99
+        Dim arraycounter As Integer = 1
 
-        While Arraybasic <= 51
-            If currentscore > i Then
-                BodyArray(Arraybasic).Visible = True
+        While arraycounter <= 51
+            If currentscore > Scorecounter Then
+                BodyArray(arraycounter).Visible = True
             End If
-            i = i + 99
-            Arraybasic = Arraybasic + 1
+            Scorecounter = Scorecounter + 99
+            arraycounter = arraycounter + 1
         End While
 
     End Sub
@@ -204,14 +204,14 @@ Public Class SnakeX_Single_Player
     ''' are ignored.
     ''' </summary>
     Public Sub SnakeBodyCollisionOnItself()
-        Dim BasicArray As Integer = 2
-        While BasicArray <= 51
-            If imgsnake.Bounds.IntersectsWith(BodyArray(BasicArray).Bounds) And BodyArray(BasicArray).Visible Then
+        Dim index As Integer = 2
+        While index <= 51
+            If imgsnake.Bounds.IntersectsWith(BodyArray(index).Bounds) And BodyArray(index).Visible Then
                 Gameover()
                 ' The first collision ends the game, so the game-over dialog opens once.
                 Exit While
             End If
-            BasicArray = BasicArray + 1
+            index = index + 1
         End While
     End Sub
 

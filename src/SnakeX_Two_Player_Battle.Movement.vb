@@ -217,9 +217,9 @@ Partial Public Class SnakeX_Two_Player_Battle
         Dim P1scoreArray As Integer() = {199, 399, 999, 1299, 1299, 2199, 2799, 3499, 3999, 4499, 4899, 5000}
         Dim SpeedArray As Integer() = {90, 85, 80, 70, 55, 45, 40, 35, 30, 25, 15, 10}
 
-        For OneTimer As Integer = 0 To 11
-            If currentP1score < P1scoreArray(OneTimer) Then
-                P1movement.Interval = SpeedArray(OneTimer)
+        For MoveIntervalIndex As Integer = 0 To 11
+            If currentP1score < P1scoreArray(MoveIntervalIndex) Then
+                P1movement.Interval = SpeedArray(MoveIntervalIndex)
                 Exit For
             ElseIf currentP1score > 5000 Then
                 P1movement.Interval = 7
@@ -231,9 +231,9 @@ Partial Public Class SnakeX_Two_Player_Battle
         ' From the tail to the head, each pass moves segment i+1 to segment i's spot and segment i
         ' to segment i-1's spot before either of those has moved.
         P1BodyArray(51).Location = P1BodyArray(50).Location
-        For ShiftArray1 As Integer = 49 To 1 Step -1
-            P1BodyArray(ShiftArray1 + 1).Location = P1BodyArray(ShiftArray1).Location
-            P1BodyArray(ShiftArray1).Location = P1BodyArray(ShiftArray1 - 1).Location
+        For index As Integer = 49 To 1 Step -1
+            P1BodyArray(index + 1).Location = P1BodyArray(index).Location
+            P1BodyArray(index).Location = P1BodyArray(index - 1).Location
         Next
 
         ' The head moves last, so segment 1 has already taken the head's previous spot.
@@ -252,12 +252,12 @@ Partial Public Class SnakeX_Two_Player_Battle
     Sub P1SnakeGrowth()
         ' Segment k shows once the score passes 99*k. For example, 250 shows segments 1 and 2, and
         ' segment 51 needs more than 5049. Segments are never hidden here.
-        Dim P1score As Integer = 99
+        Dim Scorecounter As Integer = 99
         For addBody As Integer = 1 To 51 Step +1
-            If currentP1score > P1score Then
+            If currentP1score > Scorecounter Then
                 P1BodyArray(addBody).Visible = True
             End If
-            P1score += 99
+            Scorecounter += 99
         Next
     End Sub
 
@@ -317,9 +317,9 @@ Partial Public Class SnakeX_Two_Player_Battle
         Dim P2scoreArray As Integer() = {199, 399, 999, 1299, 1299, 2199, 2799, 3499, 3999, 4499, 4899, 5000}
         Dim SpeedArray As Integer() = {90, 85, 80, 70, 55, 45, 40, 35, 30, 25, 15, 10}
 
-        For OneTimer As Integer = 0 To 11
-            If currentP2score < P2scoreArray(OneTimer) Then
-                P2movement.Interval = SpeedArray(OneTimer)
+        For MoveIntervalIndex As Integer = 0 To 11
+            If currentP2score < P2scoreArray(MoveIntervalIndex) Then
+                P2movement.Interval = SpeedArray(MoveIntervalIndex)
                 Exit For
             ElseIf currentP2score > 5000 Then
                 P2movement.Interval = 7
@@ -333,9 +333,9 @@ Partial Public Class SnakeX_Two_Player_Battle
     ''' </summary>
     Sub P2SnakeBodyLocation()
         P2BodyArray(51).Location = P2BodyArray(50).Location
-        For ShiftArray1 As Integer = 49 To 1 Step -1
-            P2BodyArray(ShiftArray1 + 1).Location = P2BodyArray(ShiftArray1).Location
-            P2BodyArray(ShiftArray1).Location = P2BodyArray(ShiftArray1 - 1).Location
+        For index As Integer = 49 To 1 Step -1
+            P2BodyArray(index + 1).Location = P2BodyArray(index).Location
+            P2BodyArray(index).Location = P2BodyArray(index - 1).Location
         Next
 
         P2BodyArray(0).Location = New Point(P2BodyArray(0).Location.X + Player2_Speed_X, P2BodyArray(0).Location.Y + Player2_Speed_Y)
@@ -352,12 +352,12 @@ Partial Public Class SnakeX_Two_Player_Battle
     ''' Same threshold as player 1: segment k shows once the score passes 99*k.
     ''' </summary>
     Sub P2SnakeGrowth()
-        Dim P2score As Integer = 99
+        Dim Scorecounter As Integer = 99
         For addBody As Integer = 1 To 51 Step +1
-            If currentP2score > P2score Then
+            If currentP2score > Scorecounter Then
                 P2BodyArray(addBody).Visible = True
             End If
-            P2score += 99
+            Scorecounter += 99
         Next
     End Sub
 

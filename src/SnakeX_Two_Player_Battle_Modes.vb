@@ -478,27 +478,27 @@ Partial Public Class SnakeX_Two_Player_Battle
     ''' first picture box of each snake shows after load.
     ''' </summary>
     Sub MakeP1andP2SnakeBodiesInvisible()
-        Dim PEzerocheck As Integer = 0
-        Dim PtwoEzerocheck As Integer = 0
+        Dim i As Integer = 0
+        Dim i2 As Integer = 0
 
-        For Each BodyArray As PictureBox In P1BodyArray
-            If PEzerocheck = 0 Then
+        For Each P1body As PictureBox In P1BodyArray
+            If i = 0 Then
                 'do nothing
             Else
                 ' The counter runs with the For Each, so it indexes the element being visited.
                 ' Index 0 is the only one skipped.
-                P1BodyArray(PEzerocheck).Visible = False
+                P1BodyArray(i).Visible = False
             End If
-            PEzerocheck += 1
+            i += 1
         Next
 
-        For Each BodyArray As PictureBox In P2BodyArray
-            If PtwoEzerocheck = 0 Then
+        For Each P2body As PictureBox In P2BodyArray
+            If i2 = 0 Then
                 'do nothing
             Else
-                P2BodyArray(PtwoEzerocheck).Visible = False
+                P2BodyArray(i2).Visible = False
             End If
-            PtwoEzerocheck += 1
+            i2 += 1
         Next
     End Sub
 #End Region
@@ -602,22 +602,22 @@ Partial Public Class SnakeX_Two_Player_Battle
         'creating apple 12 (p2watermelon red)
 
         Dim x12first As Integer
-        Dim y21first As Integer
+        Dim y12first As Integer
 
         x12first = Rnd() * (935 - 37) + 37
-        y21first = Rnd() * 322 + 427
+        y12first = Rnd() * 322 + 427
 
-        P2watermelon.Location = New Point(x12first, y21first)
+        P2watermelon.Location = New Point(x12first, y12first)
 
         'creating apple 14 (p2redgrapes red)
 
         Dim x13first As Integer
-        Dim y23first As Integer
+        Dim y13first As Integer
 
         x13first = Rnd() * (935 - 37) + 37
-        y23first = Rnd() * 322 + 427
+        y13first = Rnd() * 322 + 427
 
-        P2redgrapes.Location = New Point(x13first, y23first)
+        P2redgrapes.Location = New Point(x13first, y13first)
 
         'creating apple 15 (p2strawberries red)
 

@@ -3,9 +3,9 @@ Public Class SpaceInvadeX
 
     ''' <summary>
     ''' Shared by the ship and the bullets: every bullet that resets or hits something goes back to
-    ''' temp, so shots start from the ship's top-left corner.
+    ''' SpaceshipLocation, so shots start from the ship's top-left corner.
     ''' </summary>
-    Public temp As Point 'To avoid having to change coordinates for X position of spaceship
+    Public SpaceshipLocation As Point 'To avoid having to change coordinates for X position of spaceship
 
     'directions for various aliens that move left or right based on odds calculation method
     Public Alien1Dir As String = "Go2Right"
@@ -135,12 +135,12 @@ Public Class SpaceInvadeX
 
         Select Case e.KeyCode
 
-            Case Keys.Left 'move left, change temp coordinates x-10
-                temp.X -= 10
+            Case Keys.Left 'move left, change SpaceshipLocation coordinates x-10
+                SpaceshipLocation.X -= 10
                 ShootTimer.Enabled = True 'enable shoot timer for spaceship.
 
-            Case Keys.Right 'move right, change temp coordinates x+10
-                temp.X += 10
+            Case Keys.Right 'move right, change SpaceshipLocation coordinates x+10
+                SpaceshipLocation.X += 10
                 ShootTimer.Enabled = True 'enable shoot timer for spaceship.
 
             Case Keys.Up
@@ -161,7 +161,7 @@ Public Class SpaceInvadeX
             Bullet1.Location = New Point(Bullet1.Location.X, Bullet1.Location.Y - 15) 'change coordinates, to move upwards as bullet
         ElseIf Bullet1.Location.Y < 45 Then 'if location Y is less than 45 (top wall)
             Bullet1.Hide() 'hide bullet
-            Bullet1.Location = temp ' take back bullet coordinates to spaceship location
+            Bullet1.Location = SpaceshipLocation ' take back bullet coordinates to spaceship location
         End If
 
         ' Scores go up by 10 per kill, so bullet 2 unlocks after 8 kills (80). Bullet 3 unlocks
@@ -174,7 +174,7 @@ Public Class SpaceInvadeX
             Bullet2.Location = New Point(Bullet2.Location.X, Bullet2.Location.Y - 20) 'change coordinates, to move upwards as bullet
         ElseIf Bullet2.Location.Y < 45 Then 'if location Y is less than 45 (top wall)
             Bullet2.Hide() 'hide bullet
-            Bullet2.Location = temp ' take back bullet coordinates to spaceship location
+            Bullet2.Location = SpaceshipLocation ' take back bullet coordinates to spaceship location
         End If
 
         If Bullet3.Location.Y > 45 And score > 159 Then 'if location Y of bullet3 is greater than 45 (top wall) and score >159
@@ -182,7 +182,7 @@ Public Class SpaceInvadeX
             Bullet3.Location = New Point(Bullet3.Location.X, Bullet3.Location.Y - 25) 'change coordinates, to move upwards as bullet
         ElseIf Bullet3.Location.Y < 45 Then 'if location Y is less than 45 (top wall)
             Bullet3.Hide() 'hide bullet
-            Bullet3.Location = temp 'take back bullet coordinates to spaceship location
+            Bullet3.Location = SpaceshipLocation 'take back bullet coordinates to spaceship location
         End If
 
         If Bullet4.Location.Y > 45 And score > 219 Then 'if location Y of bullet4 is greater than 45 (top wall) and score >219
@@ -190,7 +190,7 @@ Public Class SpaceInvadeX
             Bullet4.Location = New Point(Bullet4.Location.X, Bullet4.Location.Y - 30) 'change coordinates, to move upwards as bullet
         ElseIf Bullet4.Location.Y < 45 Then 'if location Y is less than 45 (top wall)
             Bullet4.Hide() 'hide bullet
-            Bullet4.Location = temp 'take back bullet coordinates to sspaceship location
+            Bullet4.Location = SpaceshipLocation 'take back bullet coordinates to sspaceship location
         End If
 
 
@@ -198,7 +198,7 @@ Public Class SpaceInvadeX
 
     ''' <summary>
     ''' Order matters. Aliens move before collision so hits use the new positions. The ship is
-    ''' placed from temp before the wall check so the check sees where it is drawn. PlayerWin runs
+    ''' placed from SpaceshipLocation before the wall check so the check sees where it is drawn. PlayerWin runs
     ''' last so a kill made this tick counts.
     ''' </summary>
     Public Sub AnimationTimer_Tick(sender As Object, e As EventArgs) Handles AnimationTimer.Tick
@@ -207,9 +207,9 @@ Public Class SpaceInvadeX
         ontimerAlienMoveOdds() 'Odd Aliens
         ontimerAlienMoveEvens() 'Even Aliens
         Bullet_Collision_Detection() 'Bulet collision with pictures
-        ' temp is the only record of the ship's position. Keys and wall pushes change temp, and
+        ' SpaceshipLocation is the only record of the ship's position. Keys and wall pushes change SpaceshipLocation, and
         ' the ship follows it once per animation tick.
-        Spaceship.Location = temp 'display spaceship
+        Spaceship.Location = SpaceshipLocation 'display spaceship
         SpaceshipCollisionWithWalls() ' detect spaceship collision
         PlayerWin() 'fucntion to detect whether all picture boxes are cleared
     End Sub
@@ -218,9 +218,9 @@ Public Class SpaceInvadeX
         'Detect and move spaceship on collision with walls
 
         If Spaceship.Bounds.IntersectsWith(Rightwall.Bounds) Then 'if spaceship intersects into rightwall
-            temp.X -= 50 'move Spaceship by 50 on -ve  X coordinate
+            SpaceshipLocation.X -= 50 'move Spaceship by 50 on -ve  X coordinate
         ElseIf Spaceship.Bounds.IntersectsWith(LeftWall.Bounds) Then 'if spaceship intersects into leftwall
-            temp.X += 50 ' move Spaceship by 50 on +ve  X coordinat
+            SpaceshipLocation.X += 50 ' move Spaceship by 50 on +ve  X coordinat
         End If
     End Sub
 
@@ -289,7 +289,7 @@ Public Class SpaceInvadeX
                     Bullet1.Visible = False 'set visibility of bullet to false
                     ' The bullet is hidden and sent back to the ship. ShootTimer shows it again on
                     ' its next tick, since its Y is now below the ship, above 45.
-                    Bullet1.Location = temp 'put back into spaceship position
+                    Bullet1.Location = SpaceshipLocation 'put back into spaceship position
                     AddScore() 'add score of 10
                     Me.Controls.Remove(obj)
                 End If
@@ -298,7 +298,7 @@ Public Class SpaceInvadeX
                 If B2RBound.IntersectsWith(AlienRBound) And obj.Visible Then
                     obj.Visible = False 'set visibility of object to false
                     Bullet2.Visible = False 'set visibility of bullet to false
-                    Bullet2.Location = temp 'put back into spaceship position
+                    Bullet2.Location = SpaceshipLocation 'put back into spaceship position
                     AddScore() 'add score of 10
                     Me.Controls.Remove(obj)
                 End If
@@ -306,7 +306,7 @@ Public Class SpaceInvadeX
                 If B3RBound.IntersectsWith(AlienRBound) And obj.Visible Then
                     obj.Visible = False 'set visibility of object to false
                     Bullet3.Visible = False 'set visibility of bullet to false
-                    Bullet3.Location = temp 'put back into spaceship position
+                    Bullet3.Location = SpaceshipLocation 'put back into spaceship position
                     AddScore() 'add score of 10
                     Me.Controls.Remove(obj)
                 End If
@@ -314,7 +314,7 @@ Public Class SpaceInvadeX
                 If B4RBound.IntersectsWith(AlienRBound) And obj.Visible Then
                     obj.Visible = False 'set visibility of object to false
                     Bullet4.Visible = False 'set visibility of bullet to false
-                    Bullet4.Location = temp 'put back into spaceship position
+                    Bullet4.Location = SpaceshipLocation 'put back into spaceship position
                     AddScore() 'add score of 10
                     Me.Controls.Remove(obj)
                 End If
@@ -489,9 +489,9 @@ Public Class SpaceInvadeX
 
     Public Sub SetAllAliensToVisible()
         'set visibility of all aliens to true
-        Dim Alién As PictureBox
-        For Each Alién In AlienArray
-            Alién.Visible = True
+        Dim Alien As PictureBox
+        For Each Alien In AlienArray
+            Alien.Visible = True
         Next
     End Sub
 
@@ -510,7 +510,7 @@ Public Class SpaceInvadeX
         ' The aliens go into AlienArray before the first collision check, and the ship's position
         ' starts where the designer put the ship.
         AlienArraysub()
-        temp = Spaceship.Location
+        SpaceshipLocation = Spaceship.Location
         AnimationTimer.Start()
         RefreshLocalClock.Start()
     End Sub
